@@ -1,0 +1,6 @@
+''' <summary>The proxy classes of part 001, for the shared tests.</summary>
+Public Module ProxyClasses
+    Public ReadOnly Property All As Object()() = {
+        New Object() {GetType(CriminalComplaintService_3_1Wse)},
+        New Object() {GetType(CriminalComplaintService_3_1)}}
+End Module
